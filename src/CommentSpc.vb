@@ -1,0 +1,17 @@
+Public Class CommentSpc
+
+    Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
+        Me.Close()
+    End Sub
+
+    Private Sub CommentSpc_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Runs on every close, including the title-bar button, so the text is always written back.
+        EditSpc.SpcComment = txtComment.Text
+    End Sub
+
+    Private Sub CommentSpc_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' Shows the stored text each time the dialog opens.
+        txtComment.Text = EditSpc.SpcComment
+        txtComment.Focus()
+    End Sub
+End Class
