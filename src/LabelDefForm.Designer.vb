@@ -154,8 +154,6 @@ Partial Class LabelDefForm
         Me.GroupBox1.SuspendLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SpecimenDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BS_M印字項目, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BS_Mラベル定義, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'Panel1
@@ -1555,8 +1553,6 @@ Partial Class LabelDefForm
         Me.GroupBox1.PerformLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SpecimenDataSet, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BS_M印字項目, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BS_Mラベル定義, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub

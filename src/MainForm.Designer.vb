@@ -141,14 +141,9 @@ Partial Public Class MainForm
         Me.ToolStrip1.SuspendLayout()
         CType(Me.BN_D化石リスト, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.BN_D化石リスト.SuspendLayout()
-        CType(Me.BS_D化石リスト, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SpecimenDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.grpInfo.SuspendLayout()
         CType(Me.picSpecies, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BS_M産地, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BS_M種名, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BS_M属名, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BS_M分類, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox1.SuspendLayout()
         Me.Panel1.SuspendLayout()
         Me.SuspendLayout()
@@ -828,7 +823,7 @@ Partial Public Class MainForm
         '
         'chkMark3
         '
-        Me.chkMark3.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BS_D化石リスト, "選択マーク3", True))
+        Me.chkMark3.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BS_D化石リスト, "選択マーク3", True))
         Me.chkMark3.Location = New System.Drawing.Point(241, 287)
         Me.chkMark3.Name = "chkMark3"
         Me.chkMark3.Size = New System.Drawing.Size(13, 24)
@@ -836,7 +831,7 @@ Partial Public Class MainForm
         '
         'chkMark2
         '
-        Me.chkMark2.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BS_D化石リスト, "選択マーク2", True))
+        Me.chkMark2.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BS_D化石リスト, "選択マーク2", True))
         Me.chkMark2.Location = New System.Drawing.Point(155, 287)
         Me.chkMark2.Name = "chkMark2"
         Me.chkMark2.Size = New System.Drawing.Size(19, 24)
@@ -844,7 +839,7 @@ Partial Public Class MainForm
         '
         'chkMark1
         '
-        Me.chkMark1.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BS_D化石リスト, "選択マーク1", True))
+        Me.chkMark1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BS_D化石リスト, "選択マーク1", True))
         Me.chkMark1.Location = New System.Drawing.Point(66, 287)
         Me.chkMark1.Name = "chkMark1"
         Me.chkMark1.Size = New System.Drawing.Size(21, 24)
@@ -1115,15 +1110,10 @@ Partial Public Class MainForm
         CType(Me.BN_D化石リスト, System.ComponentModel.ISupportInitialize).EndInit()
         Me.BN_D化石リスト.ResumeLayout(False)
         Me.BN_D化石リスト.PerformLayout()
-        CType(Me.BS_D化石リスト, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SpecimenDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         Me.grpInfo.ResumeLayout(False)
         Me.grpInfo.PerformLayout()
         CType(Me.picSpecies, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BS_M産地, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BS_M種名, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BS_M属名, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BS_M分類, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox1.ResumeLayout(False)
         Me.Panel1.ResumeLayout(False)
         Me.ResumeLayout(False)

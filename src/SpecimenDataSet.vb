@@ -5,7 +5,7 @@ Partial Public Class SpecimenDataSet
     Inherits Global.System.Data.DataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         ' CType yields Nothing when no table of that name exists, hence the Nothing checks. A
         ' table of that name but of another class throws InvalidCastException instead. With
         ' initTable False only these table fields are rebound, and each table keeps its current

@@ -1,0 +1,29 @@
+' What the master registration forms share.
+Module MasterEdit
+
+    ' The typed row shown at the binding source's position, or Nothing.
+    Public Function CurrentRow(ByVal bs As BindingSource) As Object
+        If bs.Current Is Nothing Then Return Nothing
+        Return CType(bs.Current, DataRowView).Row
+    End Function
+
+    ' Ends the edit and writes the changes; a value the table or the database refuses is reported.
+    Public Function SaveMaster(ByVal owner As Form, ByVal bs As BindingSource, ByVal update As Action) As Boolean
+        Try
+            owner.Validate()
+            bs.EndEdit()
+            update()
+            Return True
+        Catch ex As Exception
+            MessageBox.Show(owner, "保存できませんでした。" & vbCrLf & ex.Message, owner.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return False
+        End Try
+    End Function
+
+    ' A value the grid's table refuses (a duplicate key, a wrong type) is reported, not thrown.
+    Public Sub ReportDataError(ByVal owner As Form, ByVal e As DataGridViewDataErrorEventArgs)
+        MessageBox.Show(owner, e.Exception.Message, owner.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        e.ThrowException = False
+    End Sub
+
+End Module
