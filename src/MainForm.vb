@@ -33,6 +33,11 @@ Partial Public Class MainForm
             .選択マーク2Column.DefaultValue = False
             .選択マーク3Column.DefaultValue = False
         End With
+        LoadData()
+    End Sub
+
+    ' Fills the tables the form shows from the database (at start, and after a restore or a migration).
+    Friend Sub LoadData()
         Me.MControlTableAdapter.Fill(Me.SpecimenDataSet.MControl)
         Me.M分類TableAdapter.Fill(Me.SpecimenDataSet.M分類)
         Me.M属名TableAdapter.Fill(Me.SpecimenDataSet.M属名)
