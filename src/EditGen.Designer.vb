@@ -26,11 +26,10 @@ Partial Class EditGen
         Me.cmbTaxon = New System.Windows.Forms.ComboBox
         Me.grdGenera = New System.Windows.Forms.DataGridView
         Me.cmdComment = New System.Windows.Forms.Button
+        Me.cmdAdd = New System.Windows.Forms.Button
         Me.cmdSave = New System.Windows.Forms.Button
         Me.cmdClose = New System.Windows.Forms.Button
         CType(Me.SpecimenDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BS_M分類, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BS_M属名, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.grdGenera, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -71,6 +70,7 @@ Partial Class EditGen
         '
         'grdGenera
         '
+        Me.grdGenera.AllowUserToAddRows = False
         Me.grdGenera.DataSource = Me.BS_M属名
         Me.grdGenera.Location = New System.Drawing.Point(12, 42)
         Me.grdGenera.Name = "grdGenera"
@@ -84,6 +84,13 @@ Partial Class EditGen
         Me.cmdComment.Size = New System.Drawing.Size(90, 25)
         Me.cmdComment.TabIndex = 2
         Me.cmdComment.Text = "属の解説"
+        '
+        'cmdAdd
+        '
+        Me.cmdAdd.Location = New System.Drawing.Point(390, 382)
+        Me.cmdAdd.Name = "cmdAdd"
+        Me.cmdAdd.Size = New System.Drawing.Size(90, 25)
+        Me.cmdAdd.Text = "追加"
         '
         'cmdSave
         '
@@ -108,6 +115,7 @@ Partial Class EditGen
         Me.Controls.Add(Me.cmbTaxon)
         Me.Controls.Add(Me.grdGenera)
         Me.Controls.Add(Me.cmdComment)
+        Me.Controls.Add(Me.cmdAdd)
         Me.Controls.Add(Me.cmdSave)
         Me.Controls.Add(Me.cmdClose)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
@@ -115,8 +123,6 @@ Partial Class EditGen
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "属登録"
         CType(Me.SpecimenDataSet, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BS_M分類, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BS_M属名, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.grdGenera, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
@@ -131,6 +137,7 @@ Partial Class EditGen
     Friend WithEvents cmbTaxon As System.Windows.Forms.ComboBox
     Friend WithEvents grdGenera As System.Windows.Forms.DataGridView
     Friend WithEvents cmdComment As System.Windows.Forms.Button
+    Friend WithEvents cmdAdd As System.Windows.Forms.Button
     Friend WithEvents cmdSave As System.Windows.Forms.Button
     Friend WithEvents cmdClose As System.Windows.Forms.Button
 End Class

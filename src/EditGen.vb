@@ -28,11 +28,14 @@ Public Class EditGen
         GenComment = If(row.Is属解説Null, "", row.属解説)
         CommentGen.ShowDialog(Me)
         row.属解説 = GenComment
-        BS_M属名.EndEdit()
     End Sub
 
     Private Sub grdGenera_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs) Handles grdGenera.DataError
         ReportDataError(Me, e)
+    End Sub
+
+    Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
+        AddNewRow(BS_M属名)
     End Sub
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click

@@ -19,6 +19,7 @@ Partial Class EditMaster
         Me.components = New System.ComponentModel.Container
         Me.BS_Master = New System.Windows.Forms.BindingSource(Me.components)
         Me.grdMaster = New System.Windows.Forms.DataGridView
+        Me.cmdAdd = New System.Windows.Forms.Button
         Me.cmdSave = New System.Windows.Forms.Button
         Me.cmdClose = New System.Windows.Forms.Button
         CType(Me.BS_Master, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -27,11 +28,19 @@ Partial Class EditMaster
         '
         'grdMaster
         '
+        Me.grdMaster.AllowUserToAddRows = False
         Me.grdMaster.DataSource = Me.BS_Master
         Me.grdMaster.Location = New System.Drawing.Point(12, 12)
         Me.grdMaster.Name = "grdMaster"
         Me.grdMaster.Size = New System.Drawing.Size(760, 360)
         Me.grdMaster.TabIndex = 0
+        '
+        'cmdAdd
+        '
+        Me.cmdAdd.Location = New System.Drawing.Point(490, 382)
+        Me.cmdAdd.Name = "cmdAdd"
+        Me.cmdAdd.Size = New System.Drawing.Size(90, 25)
+        Me.cmdAdd.Text = "追加"
         '
         'cmdSave
         '
@@ -53,6 +62,7 @@ Partial Class EditMaster
         '
         Me.ClientSize = New System.Drawing.Size(784, 419)
         Me.Controls.Add(Me.grdMaster)
+        Me.Controls.Add(Me.cmdAdd)
         Me.Controls.Add(Me.cmdSave)
         Me.Controls.Add(Me.cmdClose)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
@@ -65,6 +75,7 @@ Partial Class EditMaster
     End Sub
     Friend WithEvents BS_Master As System.Windows.Forms.BindingSource
     Friend WithEvents grdMaster As System.Windows.Forms.DataGridView
+    Friend WithEvents cmdAdd As System.Windows.Forms.Button
     Friend WithEvents cmdSave As System.Windows.Forms.Button
     Friend WithEvents cmdClose As System.Windows.Forms.Button
 End Class

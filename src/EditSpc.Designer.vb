@@ -29,12 +29,10 @@ Partial Class EditSpc
         Me.cmbTaxon = New System.Windows.Forms.ComboBox
         Me.grdSpecies = New System.Windows.Forms.DataGridView
         Me.cmdComment = New System.Windows.Forms.Button
+        Me.cmdAdd = New System.Windows.Forms.Button
         Me.cmdSave = New System.Windows.Forms.Button
         Me.cmdClose = New System.Windows.Forms.Button
         CType(Me.SpecimenDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BS_M分類, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BS_M種名, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BS_M属名, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.grdSpecies, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -93,6 +91,7 @@ Partial Class EditSpc
         '
         'grdSpecies
         '
+        Me.grdSpecies.AllowUserToAddRows = False
         Me.grdSpecies.DataSource = Me.BS_M種名
         Me.grdSpecies.Location = New System.Drawing.Point(12, 42)
         Me.grdSpecies.Name = "grdSpecies"
@@ -106,6 +105,13 @@ Partial Class EditSpc
         Me.cmdComment.Size = New System.Drawing.Size(90, 25)
         Me.cmdComment.TabIndex = 2
         Me.cmdComment.Text = "種の解説"
+        '
+        'cmdAdd
+        '
+        Me.cmdAdd.Location = New System.Drawing.Point(390, 382)
+        Me.cmdAdd.Name = "cmdAdd"
+        Me.cmdAdd.Size = New System.Drawing.Size(90, 25)
+        Me.cmdAdd.Text = "追加"
         '
         'cmdSave
         '
@@ -131,6 +137,7 @@ Partial Class EditSpc
         Me.Controls.Add(Me.cmbGenera)
         Me.Controls.Add(Me.grdSpecies)
         Me.Controls.Add(Me.cmdComment)
+        Me.Controls.Add(Me.cmdAdd)
         Me.Controls.Add(Me.cmdSave)
         Me.Controls.Add(Me.cmdClose)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
@@ -138,9 +145,6 @@ Partial Class EditSpc
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "種登録"
         CType(Me.SpecimenDataSet, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BS_M分類, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BS_M種名, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BS_M属名, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.grdSpecies, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
@@ -158,6 +162,7 @@ Partial Class EditSpc
     Friend WithEvents cmbGenera As System.Windows.Forms.ComboBox
     Friend WithEvents grdSpecies As System.Windows.Forms.DataGridView
     Friend WithEvents cmdComment As System.Windows.Forms.Button
+    Friend WithEvents cmdAdd As System.Windows.Forms.Button
     Friend WithEvents cmdSave As System.Windows.Forms.Button
     Friend WithEvents cmdClose As System.Windows.Forms.Button
 End Class

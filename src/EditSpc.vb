@@ -40,11 +40,14 @@ Public Class EditSpc
         SpcComment = If(row.Is種解説Null, "", row.種解説)
         CommentSpc.ShowDialog(Me)
         row.種解説 = SpcComment
-        BS_M種名.EndEdit()
     End Sub
 
     Private Sub grdSpecies_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs) Handles grdSpecies.DataError
         ReportDataError(Me, e)
+    End Sub
+
+    Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
+        AddNewRow(BS_M種名)
     End Sub
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click

@@ -7,11 +7,25 @@ Module MasterEdit
         Return CType(bs.Current, DataRowView).Row
     End Function
 
+    ' Starts a new row in the grid (the grid's own new row is off: Mono commits it empty when the
+    ' user only passes through it).
+    Public Sub AddNewRow(ByVal bs As BindingSource)
+        bs.Position = bs.IndexOf(bs.AddNew())
+    End Sub
+
     ' Ends the edit and writes the changes; a value the table or the database refuses is reported.
     Public Function SaveMaster(ByVal owner As Form, ByVal bs As BindingSource, ByVal update As Action) As Boolean
         Try
-            owner.Validate()
-            bs.EndEdit()
+            For Each grid As DataGridView In owner.Controls.OfType(Of DataGridView)()
+                grid.EndEdit()
+            Next
+            ' The grid's empty new row, still without its key, is not saved.
+            Dim view As DataRowView = TryCast(bs.Current, DataRowView)
+            If view IsNot Nothing AndAlso view.IsNew AndAlso view.Row.Table.PrimaryKey.Any(Function(k) view.Row.IsNull(k)) Then
+                bs.CancelEdit()
+            Else
+                bs.EndEdit()
+            End If
             update()
             Return True
         Catch ex As Exception
