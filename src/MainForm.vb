@@ -353,7 +353,7 @@ Partial Public Class MainForm
         If picSpecies.Image Is Nothing Then Exit Sub
         Dim viewer As New Form With {.Text = txtNumber.Text & " " & txtPicPath.Text, .AutoScroll = True, .ClientSize = picSpecies.Image.Size,
                                      .WindowState = If(Control.実寸表示モード = 1, FormWindowState.Maximized, FormWindowState.Normal)}
-        viewer.Controls.Add(New PictureBox With {.Image = picSpecies.Image, .SizeMode = PictureBoxSizeMode.AutoSize})
+        viewer.Controls.Add(New PictureBox With {.Image = New Bitmap(picSpecies.Image), .SizeMode = PictureBoxSizeMode.AutoSize})
         viewer.Show(Me)
     End Sub
 
