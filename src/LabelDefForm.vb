@@ -119,6 +119,8 @@ Partial Public Class LabelDefForm
         For n As Integer = 1 To 8
             txtTitles(n).Text = FieldText(r, "見出し" & n)
             If r.IsNull("項目ID" & n) Then
+                ' A list on a data source goes back to its first item when first set to none.
+                cmbLines(n).SelectedIndex = -1
                 cmbLines(n).SelectedIndex = -1
             Else
                 cmbLines(n).SelectedValue = r("項目ID" & n)

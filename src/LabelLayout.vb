@@ -155,6 +155,11 @@ Public Class LabelDocument
         Next
         DefaultPageSettings.PaperSize = paper
         DefaultPageSettings.Landscape = (def.用紙向き = 1)
+        ' Mono's preview pages ignore Landscape: a preview of 横 gets the paper turned instead.
+        If def.用紙向き = 1 AndAlso PrintController.IsPreview Then
+            DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize(paper.PaperName, paper.Height, paper.Width)
+            DefaultPageSettings.Landscape = False
+        End If
         nextLabel = 0
         LabelsDrawn = 0
         MyBase.OnBeginPrint(e)
