@@ -9,6 +9,7 @@ Partial Public Class MainForm
 
     ' The user chooses a label definition and the specimens, then sees their labels in a print preview.
     Private Sub ToolStripLabelPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripLabelPrint.Click, 標本ラベルLToolStripMenuItem.Click
+        If Not SaveRecord() Then Exit Sub
         Using f As New LabelPrintForm(New String() {Control.Mark1名, Control.Mark2名, Control.Mark3名})
             If f.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
             Dim labels As List(Of String()) = SpecimenLabels(f.LabelDef, f.Mark)
