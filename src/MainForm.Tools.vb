@@ -5,7 +5,7 @@ Partial Public Class MainForm
     Private Const DataFileFilter As String = "データファイル (*.db)|*.db|すべてのファイル (*.*)|*.*"
 
     Private Sub サムネイル画面SToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles サムネイル画面SToolStripMenuItem.Click
-        If Not SaveBeforeTool() Then Exit Sub
+        If Not SaveRecord() Then Exit Sub
         Dim thumbnails As New ThumbnailForm(Control)
         If thumbnails.LimitCut AndAlso Not Control.Isサム制限警告Null AndAlso Control.サム制限警告 Then
             MessageBox.Show(Me, "標本が " & thumbnails.TotalCount & " 件あり、表示数の上限を超えています。" & vbCrLf & "先頭の " & thumbnails.ShownCount & " 件を表示します。",
@@ -15,7 +15,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub 標本データのﾃｷｽﾄ出力CToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 標本データのﾃｷｽﾄ出力CToolStripMenuItem.Click
-        If Not SaveBeforeTool() Then Exit Sub
+        If Not SaveRecord() Then Exit Sub
         Using dlg As New SaveFileDialog With {.FileName = "標本データ.txt", .Filter = "テキストファイル (*.txt)|*.txt|すべてのファイル (*.*)|*.*"}
             If dlg.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
             Try
@@ -28,7 +28,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub 選択マークの一括設定SToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 選択マークの一括設定SToolStripMenuItem.Click
-        If Not SaveBeforeTool() Then Exit Sub
+        If Not SaveRecord() Then Exit Sub
         Using dlg As New MarkForm(Control, BS_D化石リスト.Count)
             If dlg.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
             Try
@@ -75,7 +75,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub データバックアップBToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles データバックアップBToolStripMenuItem.Click
-        If Not SaveBeforeTool() Then Exit Sub
+        If Not SaveRecord() Then Exit Sub
         Using dlg As New SaveFileDialog With {.FileName = "SpecimenManager_" & Now.ToString("yyyyMMdd") & ".db", .Filter = DataFileFilter}
             If dlg.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
             Try
@@ -89,7 +89,7 @@ Partial Public Class MainForm
 
     Private Sub データの復旧RToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles データの復旧RToolStripMenuItem.Click
         If MessageBox.Show(Me, "現在のデータをバックアップの内容で置き換えます。よろしいですか?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
-        If Not SaveBeforeTool() Then Exit Sub
+        If Not SaveRecord() Then Exit Sub
         Using dlg As New OpenFileDialog With {.Filter = DataFileFilter}
             If dlg.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
             Try
@@ -108,7 +108,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub データベースの最適化DToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles データベースの最適化DToolStripMenuItem.Click
-        If Not SaveBeforeTool() Then Exit Sub
+        If Not SaveRecord() Then Exit Sub
         Try
             DataTools.OptimizeDatabase()
             MessageBox.Show(Me, "データベースを最適化しました。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -118,7 +118,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub 旧版ﾃﾞｰﾀからの移行MToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 旧版ﾃﾞｰﾀからの移行MToolStripMenuItem.Click
-        If Not SaveBeforeTool() Then Exit Sub
+        If Not SaveRecord() Then Exit Sub
         Using dlg As New OpenFileDialog With {.Title = "旧版のデータファイル", .Filter = DataFileFilter}
             If dlg.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
             Try
@@ -159,18 +159,6 @@ Partial Public Class MainForm
         Me.Close()
     End Sub
 
-    ' Saves the record being edited before a tool reads or replaces the database; False (reported) when it can't.
-    Private Function SaveBeforeTool() As Boolean
-        Try
-            Me.Validate()
-            BS_D化石リスト.EndEdit()
-            D化石リストTableAdapter.Update(SpecimenDataSet.D化石リスト)
-            Return True
-        Catch ex As Exception
-            ShowToolError("編集中の標本を保存できませんでした。", ex)
-            Return False
-        End Try
-    End Function
 
     Private Sub ShowToolError(ByVal message As String, ByVal ex As Exception)
         MessageBox.Show(Me, message & vbCrLf & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

@@ -176,12 +176,34 @@ Public Class ToolTests
     End Sub
 
     <Fact>
-    Public Sub ExitClosesTheProgramWindow()
+    Public Sub ExitSavesTheShownRecordAndClosesTheProgramWindow()
         NewDatabase()
+        Database.Execute("INSERT INTO D化石リスト (整理番号) VALUES ('0001')")
         Dim form As New MainForm
         form.Show()
+        form.txtSize.Text = "7cm"
         form.終了EToolStripMenuItem.PerformClick()
         Assert.True(form.IsDisposed)
+        Assert.Equal("7cm", Scalar("SELECT 大きさ FROM D化石リスト"))
+    End Sub
+
+    <Fact>
+    Public Sub HelpOpensTheShippedPageInTheViewer()
+        NewDatabase()
+        Dim viewer As String = IO.Path.Combine(IO.Path.GetDirectoryName(Database.FilePath), "viewer.sh")
+        Dim opened As String = viewer & ".out"
+        IO.File.WriteAllText(viewer, "#!/bin/sh" & vbLf & "echo ""$1"" > '" & opened & "'" & vbLf)
+        Process.Start("chmod", "+x '" & viewer & "'").WaitForExit()
+        Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", viewer)
+        Using form As New MainForm
+            form.Show()
+            form.トピックの検索HToolStripMenuItem.PerformClick()
+            For i As Integer = 1 To 50
+                If IO.File.Exists(opened) Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Assert.Contains("Help.html", IO.File.ReadAllText(opened))
+        End Using
     End Sub
 
 End Class
