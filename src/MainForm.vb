@@ -113,10 +113,7 @@ Partial Public Class MainForm
         row.分類CD = CInt(cmbTaxon.SelectedValue)
         row.Set属CDNull()
         row.Set種CDNull()
-        bShowing = True
-        ShowGenera(row)
-        bShowing = False
-        ShowSpeciesInfo()
+        ShowLists(row)
     End Sub
 
     Private Sub cmbGenera_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbGenera.SelectedIndexChanged
@@ -124,6 +121,10 @@ Partial Public Class MainForm
         If bShowing OrElse row Is Nothing OrElse cmbGenera.SelectedValue Is Nothing Then Exit Sub
         row.属CD = CShort(cmbGenera.SelectedValue)
         row.Set種CDNull()
+        ShowLists(row)
+    End Sub
+
+    Private Sub ShowLists(ByVal row As SpecimenDataSet.D化石リストRow)
         bShowing = True
         ShowGenera(row)
         bShowing = False
@@ -143,6 +144,8 @@ Partial Public Class MainForm
         row.産地CD = CStr(cmbSource.SelectedValue)
     End Sub
 
+    Private Const BadDateMessage As String = "採集日が日付ではありません。"
+
     ' 採取日 from its text: empty text clears it; a text that is no date is refused.
     Friend Function SetCollDate(ByVal text As String) As Boolean
         Dim row As SpecimenDataSet.D化石リストRow = CurrentRecord()
@@ -159,7 +162,7 @@ Partial Public Class MainForm
 
     Private Sub txtCollDate_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtCollDate.Validating
         If Not SetCollDate(txtCollDate.Text) Then
-            MessageBox.Show(Me, "採集日が日付ではありません。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(Me, BadDateMessage, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             e.Cancel = True
         End If
     End Sub
@@ -171,7 +174,7 @@ Partial Public Class MainForm
         If row Is Nothing Then Return True
         WriteBindings(Me)
         If Not SetCollDate(txtCollDate.Text) Then
-            MessageBox.Show(Me, "採集日が日付ではありません。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(Me, BadDateMessage, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Return False
         End If
         If txtNumber.Text.Trim = "" Then
