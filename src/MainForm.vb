@@ -236,6 +236,7 @@ Partial Public Class MainForm
 
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
         If Not SaveRecord() Then Exit Sub
+        ' Mono's AddNew stays on the old row, so the new one is made current here.
         BS_D化石リスト.Position = BS_D化石リスト.IndexOf(BS_D化石リスト.AddNew())
         txtNumber.Focus()
     End Sub
