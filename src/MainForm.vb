@@ -311,12 +311,11 @@ Partial Public Class MainForm
         Return "写真パス"
     End Function
 
-    ' The picture's file: the stored path, under 画像パス when 画像パス指定方法 is 1 (relative).
-    Friend Function PictureFile() As String
-        Dim row As SpecimenDataSet.D化石リストRow = CurrentRecord()
-        If row Is Nothing OrElse row.IsNull(PictureColumn) OrElse CStr(row(PictureColumn)) = "" Then Return ""
-        If Control.画像パス指定方法 = 1 Then Return IO.Path.Combine(Control.画像パス, CStr(row(PictureColumn)))
-        Return CStr(row(PictureColumn))
+    ' A picture's file from its stored path: under 画像パス when 画像パス指定方法 is 1 (relative); "" when none.
+    Friend Shared Function PictureFile(ByVal control As SpecimenDataSet.MControlRow, ByVal stored As Object) As String
+        If IsDBNull(stored) OrElse CStr(stored) = "" Then Return ""
+        If control.画像パス指定方法 = 1 AndAlso Not control.Is画像パスNull Then Return IO.Path.Combine(control.画像パス, CStr(stored))
+        Return CStr(stored)
     End Function
 
     Private Sub ShowPicture()
@@ -324,7 +323,7 @@ Partial Public Class MainForm
         txtPicPath.Text = If(row Is Nothing, "", row(PictureColumn).ToString)
         If picSpecies.Image IsNot Nothing Then picSpecies.Image.Dispose()
         picSpecies.Image = Nothing
-        Dim file As String = PictureFile()
+        Dim file As String = If(row Is Nothing, "", PictureFile(Control, row(PictureColumn)))
         If file <> "" AndAlso IO.File.Exists(file) Then
             Using img As Image = Image.FromFile(file)
                 picSpecies.Image = New Bitmap(img)

@@ -19,7 +19,7 @@ Public Class ThumbnailForm
         Dim size As New Size(CInt(control.サム幅 * control.サム画像比率), CInt(control.サム高 * control.サム画像比率))
         flpThumbs.SuspendLayout()
         For Each row As SpecimenDataSet.Q標本サムネイルRow In rows
-            flpThumbs.Controls.Add(NewCell(row, PictureFile(control, row), size))
+            flpThumbs.Controls.Add(NewCell(row, MainForm.PictureFile(control, row("写真パス")), size))
         Next
         flpThumbs.ResumeLayout()
         lblCount.Text = If(LimitCut, TotalCount & " 件中 先頭の " & ShownCount & " 件を表示しています", ShownCount & " 件")
@@ -29,13 +29,6 @@ Public Class ThumbnailForm
     Friend Shared Function ThumbnailRows(ByVal table As SpecimenDataSet.Q標本サムネイルDataTable, ByVal limit As Integer, ByRef cut As Boolean) As List(Of SpecimenDataSet.Q標本サムネイルRow)
         cut = limit > 0 AndAlso table.Count > limit
         Return table.Cast(Of SpecimenDataSet.Q標本サムネイルRow)().Take(If(cut, limit, table.Count)).ToList()
-    End Function
-
-    ' The picture's file: 写真パス, under 画像パス when 画像パス指定方法 is 1 (relative); "" when none.
-    Friend Shared Function PictureFile(ByVal control As SpecimenDataSet.MControlRow, ByVal row As SpecimenDataSet.Q標本サムネイルRow) As String
-        If row.Is写真パスNull OrElse row.写真パス = "" Then Return ""
-        If control.画像パス指定方法 = 1 AndAlso Not control.Is画像パスNull Then Return IO.Path.Combine(control.画像パス, row.写真パス)
-        Return row.写真パス
     End Function
 
     ' The picture scaled to fit the size, or Nothing when the file is missing or not a picture.
