@@ -1054,7 +1054,7 @@ Partial Public Class MainForm
         Me.lblSpcInfo4.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblSpcInfo4.Location = New System.Drawing.Point(13, 55)
         Me.lblSpcInfo4.Name = "lblSpcInfo4"
-        Me.lblSpcInfo4.Size = New System.Drawing.Size(623, 15)
+        Me.lblSpcInfo4.Size = New System.Drawing.Size(623, 18)
         Me.lblSpcInfo4.TabIndex = 0
         Me.lblSpcInfo4.Text = "あああああ"
         '

@@ -50,6 +50,7 @@ Partial Public Class MainForm
         Next
         D化石リストTableAdapter.Update(SpecimenDataSet.D化石リスト)
         BS_D化石リスト.ResetBindings(False)
+        ShowRecord()
         Return rows.Count
     End Function
 

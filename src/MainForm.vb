@@ -72,6 +72,7 @@ Partial Public Class MainForm
         SelectValue(cmbSource, If(row Is Nothing OrElse row.Is産地CDNull, Nothing, row.産地CD))
         txtCollDate.Text = If(row Is Nothing OrElse row.Is採取日Null, "", row.採取日.ToString("yyyy/MM/dd"))
         bShowing = False
+        ReadBindings(Me)
         ShowSpeciesInfo()
         ShowPicture()
     End Sub
@@ -204,6 +205,21 @@ Partial Public Class MainForm
         Next
     End Sub
 
+    ' Shows the record's values in the bound controls, or empties them when there is none: Mono
+    ' refreshes them neither after CancelEdit nor when the list goes empty.
+    Private Sub ReadBindings(ByVal parent As Control)
+        For Each c As Control In parent.Controls
+            For Each b As Binding In c.DataBindings
+                If CurrentRecord() IsNot Nothing Then
+                    b.ReadValue()
+                Else
+                    CallByName(c, b.PropertyName, CallType.Let, If(TypeOf c Is CheckBox, CObj(False), ""))
+                End If
+            Next
+            ReadBindings(c)
+        Next
+    End Sub
+
     Private Sub BindingNavigatorMoveFirstItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorMoveFirstItem.Click
         If SaveRecord() Then BS_D化石リスト.MoveFirst()
     End Sub
@@ -221,9 +237,8 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub MainForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If Not SaveRecord() AndAlso MessageBox.Show(Me, "保存せずに終了しますか?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
-            e.Cancel = True
-        End If
+        ' Closing validates the fields first: a bad date has been told then and has set e.Cancel; Yes clears it.
+        e.Cancel = (e.Cancel OrElse Not SaveRecord()) AndAlso MessageBox.Show(Me, "保存せずに終了しますか?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No
     End Sub
 
     ' Drops the shown record's unsaved edits (a new record goes away).
@@ -363,8 +378,15 @@ Partial Public Class MainForm
     Private Sub btnFilterOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFilterOpen.Click
         If Not SaveRecord() Then Exit Sub
         Using dlg As New FilterForm(SpecimenDataSet)
-            If dlg.ShowDialog(Me) = DialogResult.OK Then BS_D化石リスト.Filter = dlg.FilterText
+            If dlg.ShowDialog(Me) = DialogResult.OK Then ShowFiltered(dlg.FilterText)
         End Using
+    End Sub
+
+    ' Narrows the shown specimens and shows the first one (Mono would keep a position past the narrowed list's end).
+    Friend Sub ShowFiltered(ByVal filter As String)
+        BS_D化石リスト.MoveFirst()
+        BS_D化石リスト.Filter = filter
+        ShowRecord()
     End Sub
 
     ' The master registrations; MainForm's lists show the change after each.

@@ -55,12 +55,19 @@ Public Class RecordTests
 
     <Fact>
     Public Sub UndoDropsTheUnsavedEdit()
+        For Each typed As String In {"98cm", "99cm"}
+            form.txtSize.Focus()
+            form.txtSize.Text = typed
+            form.btnUndo.Focus()
+            form.btnUndo.PerformClick()
+            Assert.Equal("", form.txtSize.Text)
+        Next
         form.cmbTaxon.SelectedValue = 2
-        form.txtSize.Text = "99cm"
         form.btnUndo.PerformClick()
         Assert.Equal(1, form.CurrentRecord().分類CD)
         Assert.Equal(1, form.cmbTaxon.SelectedValue)
-        Assert.Equal("", form.txtSize.Text)
+        form.BindingNavigatorMoveNextItem.PerformClick()
+        Assert.Equal(0L, Scalar("SELECT COUNT(大きさ) FROM D化石リスト"))
     End Sub
 
     <Fact>
@@ -111,17 +118,42 @@ Public Class RecordTests
     End Sub
 
     <Fact>
-    Public Sub TheFilterNarrowsTheSpecimensAndClears()
+    Public Sub TheFilterNarrowsTheSpecimensFromTheLastOneAndClears()
+        form.BindingNavigatorMoveLastItem.PerformClick()
         Using dlg As New FilterForm(form.SpecimenDataSet)
-            dlg.cmbTaxon.SelectedValue = 1
-            form.BS_D化石リスト.Filter = dlg.FilterText
+            dlg.cmbTaxon.SelectedValue = 2
+            form.ShowFiltered(dlg.FilterText)
         End Using
-        Assert.Equal(2, form.BS_D化石リスト.Count)
+        Assert.Equal(1, form.BS_D化石リスト.Count)
+        Assert.Equal("0002", form.txtNumber.Text)
+        Assert.True(form.SaveRecord())
         Using dlg As New FilterForm(form.SpecimenDataSet)
             dlg.cmdClear.PerformClick()
-            form.BS_D化石リスト.Filter = dlg.FilterText
+            form.ShowFiltered(dlg.FilterText)
         End Using
         Assert.Equal(3, form.BS_D化石リスト.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ClearingTheMarkTheListIsNarrowedByEmptiesTheScreen()
+        form.SetMarks(1, True)
+        form.ShowFiltered("選択マーク1=True")
+        form.SetMarks(1, False)
+        Assert.Null(form.CurrentRecord())
+        Assert.Equal("", form.txtNumber.Text)
+        Assert.False(form.chkMark1.Checked)
+        Assert.True(form.SaveRecord())
+    End Sub
+
+    <Fact>
+    Public Sub QuittingWithABadDateTellsItOnceAndYesClosesWithoutSaving()
+        Using boxes As New MessageBoxes
+            form.txtCollDate.Text = "abc"
+            form.終了EToolStripMenuItem.PerformClick()
+            Assert.True(form.IsDisposed)
+            Assert.Equal(1, boxes.Texts.Where(Function(t) t.Contains("採集日が日付ではありません")).Count)
+        End Using
+        Assert.Equal("2020-05-01", Scalar("SELECT substr(採取日, 1, 10) FROM D化石リスト WHERE 整理番号 = '0001'"))
     End Sub
 
 End Class

@@ -5,7 +5,6 @@ Public Class StartTests
         NewDatabase()
         Database.Execute("INSERT INTO D化石リスト (整理番号, 分類CD) VALUES (?, 1), (?, 1)", "0002", "0001")
         Using form As New MainForm
-            AddHandler AppDomain.CurrentDomain.FirstChanceException, Sub(s, ev) Console.WriteLine("FCE " & ev.Exception.ToString().Substring(0, 600))
             form.Show()
             Assert.Equal("0001", form.txtNumber.Text)
             Assert.Equal("マーク1", form.lblMark1.Text)
