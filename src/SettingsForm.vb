@@ -47,7 +47,10 @@ Public Class SettingsForm
     End Function
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
-        Me.Validate()
+        ' Each number box takes the number it shows: on Mono a typed edit may not reach Value, and Me.Validate does nothing
+        For Each box As NumericUpDown In grpRange.Controls.OfType(Of NumericUpDown)().Concat(grpThumb.Controls.OfType(Of NumericUpDown)())
+            box.Value = Math.Min(box.Maximum, Math.Max(box.Minimum, CDec(Val(box.Text))))
+        Next
         BS_MControl.EndEdit()
         Dim message As String = RangeError(table(0))
         If message <> "" Then

@@ -47,12 +47,14 @@ Public Class ThumbnailForm
     End Function
 
     Private Function NewCell(ByVal row As SpecimenDataSet.Q標本サムネイルRow, ByVal file As String, ByVal size As Size) As Panel
-        Dim cell As New Panel With {.Size = New Size(size.Width, size.Height + 30), .Margin = New Padding(4)}
         Dim picture As New PictureBox With {.Size = size, .SizeMode = PictureBoxSizeMode.CenterImage,
                                             .BorderStyle = BorderStyle.FixedSingle, .Image = LoadThumbnail(file, size)}
         Dim name As String = If(row.Is和名Null, If(row.IsM種名_学名Null, "", row.M種名_学名), row.和名)
         Dim caption As New Label With {.Text = row.整理番号 & vbCrLf & name, .Location = New Point(0, size.Height),
-                                       .Size = New Size(size.Width, 30), .TextAlign = ContentAlignment.TopCenter}
+                                       .Width = size.Width, .TextAlign = ContentAlignment.TopCenter}
+        ' As high as both lines in the label's font (a Japanese name is drawn in a taller fallback font)
+        caption.Height = TextRenderer.MeasureText(caption.Text, caption.Font).Height
+        Dim cell As New Panel With {.Size = New Size(size.Width, size.Height + caption.Height), .Margin = New Padding(4)}
         cell.Controls.Add(picture)
         cell.Controls.Add(caption)
         Return cell

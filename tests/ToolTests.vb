@@ -36,6 +36,21 @@ Public Class ToolTests
     End Sub
 
     <Fact>
+    Public Sub ThumbnailCaptionsHoldTheNumberAndTheName()
+        NewDatabase()
+        Database.Execute("INSERT INTO M種名 (分類CD, 属CD, 種CD, 和名) VALUES (1, 1, 1, 'アンモナイト')")
+        Database.Execute("INSERT INTO D化石リスト (整理番号, 分類CD, 属CD, 種CD) VALUES ('0001', 1, 1, 1)")
+        Using form As New MainForm
+            form.Show()
+            Using thumbnails As New ThumbnailForm(form.Control)
+                Dim caption As Control = thumbnails.flpThumbs.Controls(0).Controls(1)
+                Assert.Equal("0001" & vbCrLf & "アンモナイト", caption.Text)
+                Assert.True(caption.Bottom <= caption.Parent.Height AndAlso caption.Height >= TextRenderer.MeasureText(caption.Text, caption.Font).Height)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TextExportWritesAHeaderLineAndALinePerSpecimen()
         NewDatabase()
         Database.Execute("INSERT INTO M分類 (分類CD, 分類名) VALUES (1, 'アンモナイト')")
@@ -87,6 +102,24 @@ Public Class ToolTests
         Assert.Equal("要再同定", TestDatabase.Scalar("SELECT Mark1名 FROM MControl"))
         Assert.Equal(200, Count("SELECT サム幅 FROM MControl"))
         Assert.Equal(1, Count("SELECT 画像パス指定方法 FROM MControl"))
+    End Sub
+
+    <Fact>
+    Public Sub ANumberTypedIntoASettingsBoxIsTakenOnOK()
+        NewDatabase()
+        Using form As New MainForm
+            form.Show()
+            Using dlg As New SettingsForm(form.SpecimenDataSet.MControl), boxes As New MessageBoxes
+                dlg.Show()
+                Dim typing As TextBox = dlg.nud分類Min.Controls.OfType(Of TextBox)().First()
+                typing.Text = "95"
+                Assert.Equal(95, dlg.nud分類Min.Value) ' takes the edit as leaving the box does
+                typing.Text = "2"
+                dlg.cmdOK.PerformClick()
+                Assert.Equal(DialogResult.OK, dlg.DialogResult)
+            End Using
+            Assert.Equal(2, form.Control.分類MinValue)
+        End Using
     End Sub
 
     <Fact>
