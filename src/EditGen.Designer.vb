@@ -36,6 +36,7 @@ Partial Class EditGen
         'SpecimenDataSet
         '
         Me.SpecimenDataSet.DataSetName = "SpecimenDataSet"
+        Me.SpecimenDataSet.EnforceConstraints = False
         '
         'BS_M分類
         '
@@ -48,7 +49,6 @@ Partial Class EditGen
         Me.BS_M属名.DataMember = "M属名"
         Me.BS_M属名.DataSource = Me.SpecimenDataSet
         Me.BS_M属名.Filter = "分類CD=-1"
-        Me.BS_M属名.Sort = "属CD"
         '
         'lblTaxon
         '

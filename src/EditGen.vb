@@ -5,6 +5,8 @@ Public Class EditGen
 
     Private Sub EditGen_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.M分類TableAdapter.Fill(Me.SpecimenDataSet.M分類)
+        ' Mono's combo loses its selection when the fill resets its list; it is set again.
+        cmbTaxon.SelectedIndex = BS_M分類.Position
         Me.M属名TableAdapter.Fill(Me.SpecimenDataSet.M属名)
         grdGenera.Columns("表示名").Visible = False
         grdGenera.Columns("属解説").Visible = False

@@ -10,6 +10,7 @@ Public Class EditMaster
         Me.Text = title
         Me.table = table
         Me.update = update
+        table.DataSet.EnforceConstraints = False
         BS_Master.DataSource = table
     End Sub
 
@@ -40,9 +41,32 @@ Public Class EditMaster
         Next
     End Sub
 
+    ' Mono's combo cell maps neither a stored code to its name nor the chosen name to its code: the
+    ' lookup's table does. The chosen name fails as the code and comes here; its code is stored.
     Private Sub grdMaster_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs) Handles grdMaster.DataError
-        ReportDataError(Me, e)
+        Dim code As Object = Lookup(e.ColumnIndex, grdMaster(e.ColumnIndex, e.RowIndex).EditedFormattedValue, True)
+        If code Is Nothing Then
+            ReportDataError(Me, e)
+        Else
+            e.ThrowException = False
+            grdMaster.CancelEdit()
+            grdMaster(e.ColumnIndex, e.RowIndex).Value = code
+        End If
     End Sub
+
+    Private Sub grdMaster_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles grdMaster.CellFormatting
+        Dim name As Object = Lookup(e.ColumnIndex, e.Value, False)
+        If name IsNot Nothing Then e.Value = name
+    End Sub
+
+    ' The code for a lookup column's name, or the name for its code; Nothing if none.
+    Private Function Lookup(ByVal column As Integer, ByVal value As Object, ByVal byName As Boolean) As Object
+        Dim combo As DataGridViewComboBoxColumn = TryCast(grdMaster.Columns(column), DataGridViewComboBoxColumn)
+        If combo Is Nothing Then Return Nothing
+        Dim key As String = If(byName, combo.DisplayMember, combo.ValueMember)
+        Dim row As DataRow = CType(combo.DataSource, DataTable).Select().FirstOrDefault(Function(r) r(key).Equals(value))
+        Return If(row Is Nothing, Nothing, row(If(byName, combo.ValueMember, combo.DisplayMember)))
+    End Function
 
     Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
         AddNewRow(BS_Master)
@@ -60,6 +84,7 @@ Public Class EditMaster
     Private Sub EditMaster_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
         BS_Master.CancelEdit()
         table.RejectChanges()
+        table.DataSet.EnforceConstraints = True
     End Sub
 
 End Class

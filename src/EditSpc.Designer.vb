@@ -39,6 +39,7 @@ Partial Class EditSpc
         'SpecimenDataSet
         '
         Me.SpecimenDataSet.DataSetName = "SpecimenDataSet"
+        Me.SpecimenDataSet.EnforceConstraints = False
         '
         'BS_M分類
         '
@@ -51,7 +52,6 @@ Partial Class EditSpc
         Me.BS_M種名.DataMember = "M種名"
         Me.BS_M種名.DataSource = Me.SpecimenDataSet
         Me.BS_M種名.Filter = "分類CD=-1"
-        Me.BS_M種名.Sort = "種CD"
         '
         'BS_M属名
         '

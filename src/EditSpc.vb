@@ -5,6 +5,8 @@ Public Class EditSpc
 
     Private Sub EditSpc_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.M分類TableAdapter.Fill(Me.SpecimenDataSet.M分類)
+        ' Mono's combo loses its selection when a fill or a filter resets its list; it is set again.
+        cmbTaxon.SelectedIndex = BS_M分類.Position
         Me.M属名TableAdapter.Fill(Me.SpecimenDataSet.M属名)
         Me.M種名TableAdapter.Fill(Me.SpecimenDataSet.M種名)
         grdSpecies.Columns("表示名").Visible = False
@@ -23,6 +25,7 @@ Public Class EditSpc
     Private Sub ShowGenera()
         If cmbTaxon.SelectedValue Is Nothing Then Exit Sub
         BS_M属名.Filter = "分類CD=" & cmbTaxon.SelectedValue.ToString
+        cmbGenera.SelectedIndex = BS_M属名.Position
         ShowSpecies()
     End Sub
 

@@ -13,19 +13,15 @@ Module MasterEdit
         bs.Position = bs.IndexOf(bs.AddNew())
     End Sub
 
-    ' Ends the edit and writes the changes; a value the table or the database refuses is reported.
+    ' Ends the edit and writes the changes; a value the database refuses (a missing or duplicate code) is
+    ' reported and its row stays to be corrected or deleted. The master forms' tables neither enforce their
+    ' constraints nor sort their grids: Mono's grid commits a row past DataError and fails when it moves.
     Public Function SaveMaster(ByVal owner As Form, ByVal bs As BindingSource, ByVal update As Action) As Boolean
         Try
             For Each grid As DataGridView In owner.Controls.OfType(Of DataGridView)()
                 grid.EndEdit()
             Next
-            ' The grid's empty new row, still without its key, is not saved.
-            Dim view As DataRowView = TryCast(bs.Current, DataRowView)
-            If view IsNot Nothing AndAlso view.IsNew AndAlso view.Row.Table.PrimaryKey.Any(Function(k) view.Row.IsNull(k)) Then
-                bs.CancelEdit()
-            Else
-                bs.EndEdit()
-            End If
+            bs.EndEdit()
             update()
             Return True
         Catch ex As Exception
@@ -34,7 +30,7 @@ Module MasterEdit
         End Try
     End Function
 
-    ' A value the grid's table refuses (a duplicate key, a wrong type) is reported, not thrown.
+    ' A value the grid's column refuses (a wrong type) is reported, not thrown.
     Public Sub ReportDataError(ByVal owner As Form, ByVal e As DataGridViewDataErrorEventArgs)
         MessageBox.Show(owner, e.Exception.Message, owner.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         e.ThrowException = False

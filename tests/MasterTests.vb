@@ -57,7 +57,8 @@ Public Class MasterTests
 
     <Fact>
     Public Sub ASpeciesIsAddedUnderTheChosenGenus()
-        Database.Execute("INSERT INTO M属名 (分類CD, 属CD, 学名) VALUES (1, 7, 'Olenellus')")
+        Database.Execute("INSERT INTO M分類 (分類CD, 分類名) VALUES (2, '腕足類')")
+        Database.Execute("INSERT INTO M属名 (分類CD, 属CD, 学名) VALUES (1, 7, 'Olenellus'), (1, 8, 'Paedeumias')")
         Dialog(Sub()
                    Dim EditSpc As EditSpc = Forms.EditSpc
                    EditSpc.cmdAdd.PerformClick()
@@ -124,6 +125,44 @@ Public Class MasterTests
             Assert.Contains(boxes.Texts, Function(t) t.Contains("保存できませんでした"))
         End Using
         Assert.Equal("1|2", Scalar("SELECT group_concat(分類CD, '|') FROM M分類"))
+    End Sub
+
+    <Fact>
+    Public Sub CodelessNewRowsAreReportedAndKeptNotThrown()
+        Dim kept As Integer
+        Using boxes As New MessageBoxes
+            EditMaster(form.分類登録ToolStripMenuItem, Sub(dlg)
+                                                        AddRow(dlg, "分類名", "腕足類")
+                                                        AddRow(dlg, "分類名", "サンゴ類")
+                                                        dlg.cmdSave.PerformClick()
+                                                        kept = dlg.BS_Master.Count
+                                                    End Sub)
+            Assert.Contains(boxes.Texts, Function(t) t.Contains("分類CD"))
+        End Using
+        Assert.Equal(3, kept)
+        Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM M分類"))
+    End Sub
+
+    <Fact>
+    Public Sub ALocalitysPlaceAndEraAreChosenByName()
+        Database.Execute("INSERT INTO M所在地 (所在地CD, 所在地名) VALUES (1, '北海道')")
+        Database.Execute("INSERT INTO M時代区分 (時代区分CD, 時代名称) VALUES (5, '白亜紀')")
+        Database.Execute("INSERT INTO M産地 (産地コード) VALUES ('S1')")
+        Dim shown As Object = Nothing
+        Using boxes As New MessageBoxes
+            EditMaster(form.ToolStripEditSource, Sub(dlg)
+                                                     For Each column As String In {"所在地", "時代区分"}
+                                                         dlg.grdMaster.CurrentCell = dlg.grdMaster.Rows(0).Cells(column)
+                                                         dlg.grdMaster.BeginEdit(True)
+                                                         CType(dlg.grdMaster.EditingControl, ComboBox).SelectedIndex = 0
+                                                         dlg.grdMaster.EndEdit()
+                                                     Next
+                                                     shown = dlg.grdMaster.Rows(0).Cells("時代区分").FormattedValue
+                                                 End Sub)
+            Assert.Empty(boxes.Texts)
+        End Using
+        Assert.Equal("白亜紀", shown)
+        Assert.Equal("1|5", Scalar("SELECT 所在地 || '|' || 時代区分 FROM M産地"))
     End Sub
 
 End Class
