@@ -8,14 +8,18 @@ Module MasterEdit
     End Function
 
     ' Starts a new row in the grid (the grid's own new row is off: Mono commits it empty when the
-    ' user only passes through it).
+    ' user only passes through it). It goes into the table at once: Mono's grid shows a second row
+    ' when a row begun with AddNew is committed.
     Public Sub AddNewRow(ByVal bs As BindingSource)
-        bs.Position = bs.IndexOf(bs.AddNew())
+        Dim table As DataTable = CType(bs.List, DataView).Table
+        table.Rows.Add(table.NewRow())
+        bs.MoveLast()
     End Sub
 
     ' Ends the edit and writes the changes; a value the database refuses (a missing or duplicate code) is
     ' reported and its row stays to be corrected or deleted. The master forms' tables neither enforce their
-    ' constraints nor sort their grids: Mono's grid commits a row past DataError and fails when it moves.
+    ' constraints nor sort their grids (their rows come in code order): Mono's grid commits a row past
+    ' DataError and fails when it moves.
     Public Function SaveMaster(ByVal owner As Form, ByVal bs As BindingSource, ByVal update As Action) As Boolean
         Try
             For Each grid As DataGridView In owner.Controls.OfType(Of DataGridView)()

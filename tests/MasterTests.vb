@@ -129,17 +129,19 @@ Public Class MasterTests
 
     <Fact>
     Public Sub CodelessNewRowsAreReportedAndKeptNotThrown()
-        Dim kept As Integer
+        Dim kept, shown As Integer
         Using boxes As New MessageBoxes
             EditMaster(form.分類登録ToolStripMenuItem, Sub(dlg)
                                                         AddRow(dlg, "分類名", "腕足類")
                                                         AddRow(dlg, "分類名", "サンゴ類")
                                                         dlg.cmdSave.PerformClick()
                                                         kept = dlg.BS_Master.Count
+                                                        shown = dlg.grdMaster.Rows.Count
                                                     End Sub)
             Assert.Contains(boxes.Texts, Function(t) t.Contains("分類CD"))
         End Using
         Assert.Equal(3, kept)
+        Assert.Equal(3, shown)
         Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM M分類"))
     End Sub
 

@@ -86,14 +86,14 @@ Namespace SpecimenDataSetTableAdapters
     Public Class M属名TableAdapter
         Inherits SqliteTableAdapter(Of SpecimenDataSet.M属名DataTable)
         Public Sub New()
-            MyBase.New("SELECT *, 学名 || ' ' || IFNULL(日本語表記, '') AS 表示名 FROM M属名", {"分類CD", "属CD"})
+            MyBase.New("SELECT *, 学名 || ' ' || IFNULL(日本語表記, '') AS 表示名 FROM M属名 ORDER BY 分類CD, 属CD", {"分類CD", "属CD"})
         End Sub
     End Class
 
     Public Class M種名TableAdapter
         Inherits SqliteTableAdapter(Of SpecimenDataSet.M種名DataTable)
         Public Sub New()
-            MyBase.New("SELECT *, 学名 || ' ' || IFNULL(日本語表記, '') AS 表示名 FROM M種名", {"分類CD", "属CD", "種CD"})
+            MyBase.New("SELECT *, 学名 || ' ' || IFNULL(日本語表記, '') AS 表示名 FROM M種名 ORDER BY 分類CD, 属CD, 種CD", {"分類CD", "属CD", "種CD"})
         End Sub
     End Class
 
