@@ -72,7 +72,7 @@ Partial Public Class MainForm
         SelectValue(cmbSource, If(row Is Nothing OrElse row.Is産地CDNull, Nothing, row.産地CD))
         txtCollDate.Text = If(row Is Nothing OrElse row.Is採取日Null, "", row.採取日.ToString("yyyy/MM/dd"))
         bShowing = False
-        ReadBindings(Me)
+        ReadBindings()
         ShowSpeciesInfo()
         ShowPicture()
     End Sub
@@ -173,7 +173,7 @@ Partial Public Class MainForm
     Friend Function SaveRecord() As Boolean
         Dim row As SpecimenDataSet.D化石リストRow = CurrentRecord()
         If row Is Nothing Then Return True
-        WriteBindings(Me)
+        WriteBindings()
         If Not SetCollDate(txtCollDate.Text) Then
             MessageBox.Show(Me, BadDateMessage, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Return False
@@ -195,28 +195,23 @@ Partial Public Class MainForm
     ' Puts what the bound controls hold into the record (the tool buttons take no focus, so no
     ' validation does it). Unchanged values are left alone: writing a new row's key twice trips
     ' its unique constraint on Mono.
-    Private Sub WriteBindings(ByVal parent As Control)
-        For Each c As Control In parent.Controls
-            For Each b As Binding In c.DataBindings
-                Dim source As Object = CType(b.BindingManagerBase.Current, DataRowView)(b.BindingMemberInfo.BindingField)
-                If CallByName(c, b.PropertyName, CallType.Get).ToString <> source.ToString Then b.WriteValue()
-            Next
-            WriteBindings(c)
+    Private Sub WriteBindings()
+        For Each b As Binding In BS_D化石リスト.CurrencyManager.Bindings
+            Dim source As Object = CType(b.BindingManagerBase.Current, DataRowView)(b.BindingMemberInfo.BindingField)
+            If CallByName(b.Control, b.PropertyName, CallType.Get).ToString <> source.ToString Then b.WriteValue()
         Next
     End Sub
 
     ' Shows the record's values in the bound controls, or empties them when there is none: Mono
     ' refreshes them neither after CancelEdit nor when the list goes empty.
-    Private Sub ReadBindings(ByVal parent As Control)
-        For Each c As Control In parent.Controls
-            For Each b As Binding In c.DataBindings
-                If CurrentRecord() IsNot Nothing Then
-                    b.ReadValue()
-                Else
-                    CallByName(c, b.PropertyName, CallType.Let, If(TypeOf c Is CheckBox, CObj(False), ""))
-                End If
-            Next
-            ReadBindings(c)
+    Private Sub ReadBindings()
+        Dim shown As Boolean = CurrentRecord() IsNot Nothing
+        For Each b As Binding In BS_D化石リスト.CurrencyManager.Bindings
+            If shown Then
+                b.ReadValue()
+            Else
+                CallByName(b.Control, b.PropertyName, CallType.Let, If(TypeOf b.Control Is CheckBox, CObj(False), ""))
+            End If
         Next
     End Sub
 
