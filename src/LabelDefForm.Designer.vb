@@ -1391,7 +1391,7 @@ Partial Class LabelDefForm
         Me.txtMarginL.Name = "txtMarginL"
         Me.txtMarginL.Size = New System.Drawing.Size(28, 19)
         Me.txtMarginL.TabIndex = 13
-        Me.txtMarginL.Text = DEFAULT_FONT_SIZE
+        Me.txtMarginL.Text = "10"
         '
         'Label4
         '
