@@ -160,7 +160,6 @@ Partial Public Class MainForm
         Me.Close()
     End Sub
 
-
     Private Sub ShowToolError(ByVal message As String, ByVal ex As Exception)
         MessageBox.Show(Me, message & vbCrLf & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
     End Sub
